@@ -1,0 +1,153 @@
+Option Compare Text
+Imports Ionic.Zip
+Public Class frmmanagelists
+    Private Sub frmmanagelists_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim x As String
+        For Each x In My.Settings.savedlists
+            lblist.Items.Add(x)
+        Next
+    End Sub
+
+    Private Sub tsbdel_Click(sender As Object, e As EventArgs) Handles tsbdel.Click
+        If lblist.SelectedItems.Count = 0 Then Exit Sub
+        Dim selectedlist As String = lblist.SelectedItem.ToString()
+        With frmMain
+            Dim dr As MsgBoxResult = MsgBox("Delete the selected list?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirm Delete")
+            If dr = MsgBoxResult.Yes Then
+                .LoadSavedListToolStripMenuItem.DropDownItems.RemoveByKey(selectedlist)
+                If My.Settings.savedlists Is Nothing Then My.Settings.savedlists = New System.Collections.Specialized.StringCollection
+                With My.Settings.savedlists
+                    .Remove(selectedlist)
+                End With
+                Try
+                    ' The list box entry is removed only if the delete does not throw. The
+                    ' settings entry and menu item are already removed by then.
+                    System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\HatLists\" & .CleanInput(selectedlist) & ".lst")
+                    lblist.Items.Remove(lblist.SelectedItem)
+                Catch ex As Exception
+                End Try
+                If selectedlist = .lastloadedlist Then
+                    .Panel1.Text = "List:"
+                    .lastloadedlist = ""
+                End If
+            End If
+        End With
+    End Sub
+
+    Private Sub savepkg(zname As String)
+        Dim sb As New System.Text.StringBuilder
+        Dim x As String
+        For Each x In My.Settings.savedlists
+            sb.AppendLine(x)
+        Next
+        Try
+            If Not IO.Directory.Exists(My.Settings.listloc) Then IO.Directory.CreateDirectory(My.Settings.listloc)
+            ' listloc must already end with a separator, because names are joined to it directly.
+            ' This file is written before zipping so that it goes into the archive.
+            Using savelistnames As New IO.StreamWriter(My.Settings.listloc & "listnames.txt")
+                savelistnames.Write(sb.ToString())
+            End Using
+        Catch ex As Exception
+            Dim errormessage As String = "Error writing file to disk. The error returned was: " & ex.Message
+            MessageBox.Show(errormessage, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+
+        Try
+            Using zip1 As Ionic.Zip.ZipFile = New ZipFile
+                Dim filenames() As String = IO.Directory.GetFiles(My.Settings.listloc)
+                Dim fname As String
+                For Each fname In filenames
+                    Dim savedlist As String
+                    For Each savedlist In My.Settings.savedlists
+                        ' Only files named after a saved list, plus listnames.txt, go into the
+                        ' archive. Option Compare Text makes this match case-insensitive.
+                        If fname = My.Settings.listloc & frmMain.CleanInput(savedlist) & ".lst" Then zip1.AddFile(fname, "")
+                    Next
+                    If fname.EndsWith("listnames.txt") Then zip1.AddFile(fname, "")
+                Next
+            
+                ' To save the pkg file 
+                zip1.Save(zname)
+            End Using
+        Catch exc1 As Exception
+            ' Zip failures go only to the console, so the user sees no message.
+            System.Console.Error.WriteLine("exception: {0}", exc1.ToString)
+        End Try
+    End Sub
+
+    Private Sub loadpkg(filepath As String)
+        Using zip1 As ZipFile = ZipFile.Read(filepath)
+            zip1.StatusMessageTextWriter = System.Console.Out
+            ' Every file in listloc is deleted permanently, not sent to the recycle bin, before
+            ' anything is extracted. If listnames.txt is missing from the archive, the old lists
+            ' are gone and the names cannot be rebuilt.
+            For Each fl As String In My.Computer.FileSystem.GetFiles(My.Settings.listloc)
+                My.Computer.FileSystem.DeleteFile(fl, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            Next
+            ' Entries whose resolved path falls outside listloc are skipped. The trailing
+            ' separator keeps a sibling folder with the same prefix from passing the check. An
+            ' empty listloc resolves to the current directory.
+            Dim basedir As String = IO.Path.GetFullPath(If(String.IsNullOrEmpty(My.Settings.listloc), ".", My.Settings.listloc))
+            If Not basedir.EndsWith(IO.Path.DirectorySeparatorChar.ToString()) Then basedir &= IO.Path.DirectorySeparatorChar
+            For Each entry As ZipEntry In zip1.Entries
+                Dim target As String = IO.Path.GetFullPath(IO.Path.Combine(basedir, entry.FileName))
+                If target.StartsWith(basedir, StringComparison.OrdinalIgnoreCase) Then entry.Extract(My.Settings.listloc)
+            Next
+        End Using
+        ' The saved names are rebuilt only from listnames.txt, one per line, in the order savepkg
+        ' wrote them.
+        My.Settings.savedlists.Clear()
+
+        Try
+            Dim sr As New IO.StreamReader(New IO.FileStream(My.Settings.listloc & "listnames.txt", IO.FileMode.Open))
+            Dim infile As String
+            Do Until sr.EndOfStream = True
+                infile = sr.ReadLine()
+                My.Settings.savedlists.Add(infile)
+            Loop
+            sr.Close()
+        Catch ex As Exception
+            Dim errormessage As String = "There was an error opening a file. The error returned was """ & ex.Message
+            MessageBox.Show(errormessage, "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
+        End Try
+        lblist.Items.Clear()
+        Dim x As String
+        For Each x In My.Settings.savedlists
+            lblist.Items.Add(x)
+        Next
+    End Sub
+
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub tsbexport_Click(sender As Object, e As EventArgs) Handles tsbexport.Click
+        If My.Settings.savedlists.Count = 0 Then Exit Sub
+        ' A "::" prefix with a shell class ID opens the dialog at that virtual folder.
+        sfd.InitialDirectory = "::{20D04FE0-3AEA-1069-A2D8-08002B30309D}"
+        If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            savepkg(sfd.FileName)
+        End If
+    End Sub
+
+    Private Const STR_MYCOMPUTER_CLSID As String = "{20D04FE0-3AEA-1069-A2D8-08002B30309D}"
+
+    Private Sub tsbimport_Click(sender As Object, e As EventArgs) Handles tsbimport.Click
+        ofd.InitialDirectory = "::" & STR_MYCOMPUTER_CLSID
+        Dim dr As DialogResult = ofd.ShowDialog()
+        If Not String.IsNullOrEmpty(ofd.FileName) And dr = Windows.Forms.DialogResult.OK Then
+            If Not String.IsNullOrEmpty(sfd.FileName) Then
+                ' Confirmation is asked only when there are lists to overwrite.
+                If My.Settings.savedlists.Count > 0 Then
+                    Dim dr2 As DialogResult
+                    dr2 = MessageBox.Show("This will overwrite any lists that you currently have saved in the program. Are you sure you wish to continue?", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+                    If dr2 = Windows.Forms.DialogResult.Yes Then loadpkg(ofd.FileName())
+                Else
+                    loadpkg(ofd.FileName)
+                End If
+            End If
+        End If
+    End Sub
+End Class
