@@ -22,7 +22,7 @@ Public Class frmmanagelists
                 Try
                     ' The list box entry is removed only if the delete does not throw. The
                     ' settings entry and menu item are already removed by then.
-                    System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\HatLists\" & .CleanInput(selectedlist) & ".lst")
+                    System.IO.File.Delete(My.Settings.listloc & .CleanInput(selectedlist) & ".lst")
                     lblist.Items.Remove(lblist.SelectedItem)
                 Catch ex As Exception
                 End Try
@@ -30,6 +30,31 @@ Public Class frmmanagelists
                     .Panel1.Text = "List:"
                     .lastloadedlist = ""
                 End If
+            End If
+        End With
+    End Sub
+
+    Private Sub tsbedit_Click(sender As Object, e As EventArgs) Handles tsbedit.Click
+        If lblist.SelectedItems.Count = 0 Then Exit Sub
+        Dim oldname As String = lblist.SelectedItem.ToString()
+        Dim newname As String = InputBox("New name for the selected list:", "Rename list", oldname)
+        If newname = "" Or newname = oldname Then Exit Sub
+        With frmMain
+            Try
+                System.IO.File.Move(My.Settings.listloc & .CleanInput(oldname) & ".lst", My.Settings.listloc & .CleanInput(newname) & ".lst")
+            Catch ex As Exception
+                MessageBox.Show("Error renaming the list. The error returned was: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
+            My.Settings.savedlists(My.Settings.savedlists.IndexOf(oldname)) = newname
+            lblist.Items(lblist.SelectedIndex) = newname
+            With .LoadSavedListToolStripMenuItem.DropDownItems(oldname)
+                .Name = newname
+                .Text = newname
+            End With
+            If oldname = .lastloadedlist Then
+                .lastloadedlist = newname
+                .Panel1.Text = "List: " & newname
             End If
         End With
     End Sub

@@ -140,9 +140,9 @@ Partial Public Class frmpref
         fldrdlg.ShowDialog()
         If Not String.IsNullOrEmpty(fldrdlg.SelectedPath) Then
             saveloc = fldrdlg.SelectedPath
-            ' Ends with a backslash, like the default path.
-            If Not saveloc.EndsWith("\") Then
-                saveloc += "\"
+            ' Ends with the system's separator ("\" on Windows), like the default path.
+            If Not saveloc.EndsWith(IO.Path.DirectorySeparatorChar) Then
+                saveloc += IO.Path.DirectorySeparatorChar
             End If
             lblsaveloc.Text = saveloc
 
