@@ -65,7 +65,8 @@ Public Class DialogTests
             manage.sfd.FileName = zip
             Answer(Sub() manage.tsbexport.PerformClick())
         End Using
-        For Each file As String In IO.Directory.GetFiles(folder)
+        ' Deleted as Delete does, the lists leave listnames.txt behind for the import to replace.
+        For Each file As String In IO.Directory.GetFiles(folder, "*.lst")
             IO.File.Delete(file)
         Next
         settings.savedlists.Clear()
