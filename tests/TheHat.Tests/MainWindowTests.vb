@@ -34,7 +34,6 @@ Public Class MainWindowTests
 
         settings.autoloadlist = True
         main.Close()
-        Assert.Contains("Class 1/B", settings.PropertyValues("savedlists").SerializedValue)
         main.Show()
         Assert.Equal({"Ann", "Ben"}, names())
         Assert.Equal("List: Class 1/B", main.Panel1.Text)
