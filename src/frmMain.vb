@@ -20,8 +20,6 @@ Public Class frmMain
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.lastlist = lastloadedlist
-        ' Mono saves a collection setting that was changed in place only once it is assigned again.
-        My.Settings.savedlists = My.Settings.savedlists
     End Sub
 
     ''' <summary>
