@@ -37,6 +37,10 @@ Public Class MainWindowTests
         main.Show()
         Assert.Equal({"Ann", "Ben"}, names())
         Assert.Equal("List: Class 1/B", main.Panel1.Text)
+
+        IO.File.Delete(folder & "Class 1B.lst")
+        Assert.Equal({"Error"}, Answer(Sub() main.LoadSavedListToolStripMenuItem.DropDownItems("Class 1/B").PerformClick()))
+        Assert.Equal({"Ann", "Ben"}, names())
     End Sub
 
     <Fact>
