@@ -23,10 +23,7 @@ Public Class ColorPicker
     ''' <summary>
     ''' Selects the item of this colour; a colour that no item has changes nothing.
     ''' </summary>
-    Public Shadows Property SelectedValue As Color
-        Get
-            Return If(SelectedItem Is Nothing, Color.Empty, SelectedItem.Color)
-        End Get
+    Public Shadows WriteOnly Property SelectedValue As Color
         Set(ByVal value As Color)
             For Each item As ColorItem In Items
                 If item.Color.ToArgb() = value.ToArgb() Then SelectedItem = item
