@@ -79,8 +79,10 @@ Partial Public Class frmpref
             If Not String.IsNullOrEmpty(saveloc) Then
                 ' Both paths are made full before comparing, and Option Compare Text makes the
                 ' comparison ignore case, so the same folder written another way does not copy
-                ' onto itself.
-                If System.IO.Path.GetFullPath(saveloc) <> System.IO.Path.GetFullPath(.listloc) Then
+                ' onto itself. When no folder was saved yet, there are no lists to copy.
+                If String.IsNullOrEmpty(.listloc) Then
+                    .listloc = saveloc
+                ElseIf System.IO.Path.GetFullPath(saveloc) <> System.IO.Path.GetFullPath(.listloc) Then
                     ' Existing lists are copied, overwriting files of the same name, before
                     ' listloc moves to the new folder.
                     Global.Microsoft.VisualBasic.FileIO.FileSystem.CopyDirectory(.listloc, saveloc, True)
