@@ -14,18 +14,20 @@ Public Class frmmanagelists
         With frmMain
             Dim dr As MsgBoxResult = MsgBox("Delete the selected list?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirm Delete")
             If dr = MsgBoxResult.Yes Then
+                Try
+                    ' The list box entry, settings entry and menu item are removed only if the
+                    ' delete does not throw.
+                    System.IO.File.Delete(My.Settings.listloc & .CleanInput(selectedlist) & ".lst")
+                    lblist.Items.Remove(lblist.SelectedItem)
+                Catch ex As Exception
+                    MessageBox.Show("Error deleting the list. The error returned was: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End Try
                 .LoadSavedListToolStripMenuItem.DropDownItems.RemoveByKey(selectedlist)
                 If My.Settings.savedlists Is Nothing Then My.Settings.savedlists = New System.Collections.Specialized.StringCollection
                 With My.Settings.savedlists
                     .Remove(selectedlist)
                 End With
-                Try
-                    ' The list box entry is removed only if the delete does not throw. The
-                    ' settings entry and menu item are already removed by then.
-                    System.IO.File.Delete(My.Settings.listloc & .CleanInput(selectedlist) & ".lst")
-                    lblist.Items.Remove(lblist.SelectedItem)
-                Catch ex As Exception
-                End Try
                 If selectedlist = .lastloadedlist Then
                     .Panel1.Text = "List:"
                     .lastloadedlist = ""
@@ -75,6 +77,7 @@ Public Class frmmanagelists
         Catch ex As Exception
             Dim errormessage As String = "Error writing file to disk. The error returned was: " & ex.Message
             MessageBox.Show(errormessage, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
@@ -96,17 +99,22 @@ Public Class frmmanagelists
                 zip1.Save(zname)
             End Using
         Catch exc1 As Exception
-            ' Zip failures go only to the console, so the user sees no message.
             System.Console.Error.WriteLine("exception: {0}", exc1.ToString)
+            MessageBox.Show("Error saving the package. The error returned was: " & exc1.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub loadpkg(filepath As String)
         Using zip1 As ZipFile = ZipFile.Read(filepath)
             zip1.StatusMessageTextWriter = System.Console.Out
+            ' A package without list files or listnames.txt is turned away before anything is
+            ' deleted, as the names could not be rebuilt from it.
+            If zip1.SelectEntries("*.lst").Count = 0 Or Not zip1.ContainsEntry("listnames.txt") Then
+                MessageBox.Show("The file is not a package of saved lists.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             ' Every file in listloc is deleted permanently, not sent to the recycle bin, before
-            ' anything is extracted. If listnames.txt is missing from the archive, the old lists
-            ' are gone and the names cannot be rebuilt.
+            ' anything is extracted.
             For Each fl As String In My.Computer.FileSystem.GetFiles(My.Settings.listloc)
                 My.Computer.FileSystem.DeleteFile(fl, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
             Next
@@ -134,7 +142,7 @@ Public Class frmmanagelists
             sr.Close()
         Catch ex As Exception
             Dim errormessage As String = "There was an error opening a file. The error returned was """ & ex.Message
-            MessageBox.Show(errormessage, "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
+            MessageBox.Show(errormessage, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         lblist.Items.Clear()
         Dim x As String
@@ -163,7 +171,7 @@ Public Class frmmanagelists
         ofd.InitialDirectory = "::" & STR_MYCOMPUTER_CLSID
         Dim dr As DialogResult = ofd.ShowDialog()
         If Not String.IsNullOrEmpty(ofd.FileName) And dr = Windows.Forms.DialogResult.OK Then
-            If Not String.IsNullOrEmpty(sfd.FileName) Then
+            If Not String.IsNullOrEmpty(ofd.FileName) Then
                 ' Confirmation is asked only when there are lists to overwrite.
                 If My.Settings.savedlists.Count > 0 Then
                     Dim dr2 As DialogResult

@@ -82,4 +82,26 @@ Public Class DialogTests
         main.LoadSavedListToolStripMenuItem.DropDownItems("One").PerformClick()
         Assert.Equal({"Ann", "Ben"}, names())
     End Sub
+
+    <Fact>
+    Public Sub Export_or_import_that_fails_says_so_and_keeps_the_lists()
+        savelist("One", "Ann")
+        Dim zip As String = IO.Path.GetTempFileName() & ".zip"
+        Using package As New Ionic.Zip.ZipFile
+            package.AddEntry("Two.lst", "Cy")
+            package.Save(zip)
+        End Using
+        Using manage As New Global.TheHat.frmmanagelists
+            manage.Show()
+            manage.sfd.FileName = folder & "One.lst" & IO.Path.DirectorySeparatorChar & "hatlists.zip"
+            Assert.Equal({"Save As", "Error"}, Answer(Sub() manage.tsbexport.PerformClick()))
+            ' A package without listnames.txt is turned away before the lists are deleted.
+            manage.ofd.FileName = zip
+            Assert.Equal({"Open", "Please Confirm", "Error"}, Answer(Sub() manage.tsbimport.PerformClick()))
+            Assert.Equal({"One"}, manage.lblist.Items.Cast(Of String))
+        End Using
+        IO.File.Delete(zip)
+        Assert.Equal({"One"}, settings.savedlists.Cast(Of String))
+        Assert.True(IO.File.Exists(folder & "One.lst"))
+    End Sub
 End Class
