@@ -130,7 +130,7 @@ Partial Public Class frmpref
 
     End Sub
 
-    Private Sub TrackBar1_Scroll(sender As System.Object, e As System.EventArgs) Handles fontsztrackbar.Scroll
+    Private Sub fontsztrackbar_Scroll(sender As System.Object, e As System.EventArgs) Handles fontsztrackbar.Scroll
         lblsample.Font = New Font("ChocolateBox", CType(fontsztrackbar.Value, Single), FontStyle.Bold)
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class frmpref
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles savefldrbttn.Click
+    Private Sub savefldrbttn_Click(sender As System.Object, e As System.EventArgs) Handles savefldrbttn.Click
         fldrdlg.ShowDialog()
         If Not String.IsNullOrEmpty(fldrdlg.SelectedPath) Then
             saveloc = fldrdlg.SelectedPath
