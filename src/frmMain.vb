@@ -113,7 +113,7 @@ Public Class frmMain
         End If
         With frmHat
             .lblwinner.Text = My.Settings.winnertext
-            .lblname.Font = New Font("ChocolateBox", CType(My.Settings.drawfontsz, Single), FontStyle.Bold)
+            .lblname.Font = New Font("ChocolateBox", My.Settings.drawfontsz, FontStyle.Bold)
             .lblname.Text = lvnames.Items(rand.Next(lvnames.Items.Count)).Text
             .Show()
             .BringToFront()

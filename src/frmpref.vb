@@ -31,7 +31,7 @@ Partial Public Class frmpref
             End If
 
             ' The setting stores "no duplicates", the inverse of what the checkbox shows.
-            chkdupe.Checked = Not CBool(.nodupes)
+            chkdupe.Checked = Not .nodupes
             chkshake.Checked = .shaky
             chkflash.Checked = .flashy
             chksound.Checked = .noisy
@@ -45,7 +45,7 @@ Partial Public Class frmpref
             ' The saved size must lie within the trackbar range of 13 to 23, or assigning Value
             ' throws.
             fontsztrackbar.Value = .drawfontsz
-            lblsample.Font = New Font("ChocolateBox", CType(fontsztrackbar.Value, Single), FontStyle.Bold)
+            lblsample.Font = New Font("ChocolateBox", fontsztrackbar.Value, FontStyle.Bold)
             chkmusic.Checked = .drawmusic
             txtprec.Text = .winnertext
         End With
@@ -58,14 +58,14 @@ Partial Public Class frmpref
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         With My.Settings
-            .nodupes = Not CBool(chkdupe.Checked)
+            .nodupes = Not chkdupe.Checked
             .shaky = chkshake.Checked
             .flashy = chkflash.Checked
             .noisy = chksound.Checked
-            .picktheme = CType(cmbpicktheme.SelectedIndex, Integer)
+            .picktheme = cmbpicktheme.SelectedIndex
             .DisableInitialAnim = chkdisinit.Checked
             .DisableExtraAnim = chkdisex.Checked
-            .shufflesound = CType(cmboshufflesound.SelectedIndex, Integer)
+            .shufflesound = cmboshufflesound.SelectedIndex
             .autoupdate = chkupdate.Checked
             .autoloadlist = chksavelist.Checked
             .drawfontsz = fontsztrackbar.Value
@@ -73,7 +73,7 @@ Partial Public Class frmpref
             .winnertext = txtprec.Text
             .hatbackcolor = hbg.SelectedItem.Color
             ' Applies the colour to the hat form at once, not only on the next start.
-            Global.TheHat.My.Forms.frmHat.BackColor = hbg.SelectedItem.Color
+            frmHat.BackColor = hbg.SelectedItem.Color
 
 
             If Not String.IsNullOrEmpty(saveloc) Then
@@ -131,7 +131,7 @@ Partial Public Class frmpref
     End Sub
 
     Private Sub fontsztrackbar_Scroll(sender As System.Object, e As System.EventArgs) Handles fontsztrackbar.Scroll
-        lblsample.Font = New Font("ChocolateBox", CType(fontsztrackbar.Value, Single), FontStyle.Bold)
+        lblsample.Font = New Font("ChocolateBox", fontsztrackbar.Value, FontStyle.Bold)
     End Sub
 
     Private Sub lblsample_Click(sender As System.Object, e As System.EventArgs) Handles lblsample.Click
