@@ -75,8 +75,7 @@ Public Class frmmanagelists
                 savelistnames.Write(sb.ToString())
             End Using
         Catch ex As Exception
-            Dim errormessage As String = "Error writing file to disk. The error returned was: " & ex.Message
-            MessageBox.Show(errormessage, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Error writing file to disk. The error returned was: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
@@ -141,8 +140,7 @@ Public Class frmmanagelists
             Loop
             sr.Close()
         Catch ex As Exception
-            Dim errormessage As String = "There was an error opening a file. The error returned was """ & ex.Message
-            MessageBox.Show(errormessage, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("There was an error opening a file. The error returned was """ & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         lblist.Items.Clear()
         Dim x As String
@@ -159,7 +157,7 @@ Public Class frmmanagelists
     Private Sub tsbexport_Click(sender As Object, e As EventArgs) Handles tsbexport.Click
         If My.Settings.savedlists.Count = 0 Then Exit Sub
         ' A "::" prefix with a shell class ID opens the dialog at that virtual folder.
-        sfd.InitialDirectory = "::{20D04FE0-3AEA-1069-A2D8-08002B30309D}"
+        sfd.InitialDirectory = "::" & STR_MYCOMPUTER_CLSID
         If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
             savepkg(sfd.FileName)
         End If
@@ -174,9 +172,8 @@ Public Class frmmanagelists
             If Not String.IsNullOrEmpty(ofd.FileName) Then
                 ' Confirmation is asked only when there are lists to overwrite.
                 If My.Settings.savedlists.Count > 0 Then
-                    Dim dr2 As DialogResult
-                    dr2 = MessageBox.Show("This will overwrite any lists that you currently have saved in the program. Are you sure you wish to continue?", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-                    If dr2 = Windows.Forms.DialogResult.Yes Then loadpkg(ofd.FileName())
+                    Dim dr2 As DialogResult = MessageBox.Show("This will overwrite any lists that you currently have saved in the program. Are you sure you wish to continue?", "Please Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+                    If dr2 = Windows.Forms.DialogResult.Yes Then loadpkg(ofd.FileName)
                 Else
                     loadpkg(ofd.FileName)
                 End If
